@@ -1,9 +1,9 @@
 Public Class Form1
 
     ''' <summary>
-    ''' Handles btnConverterString despite its name; turns the binary box back into text.
+    ''' Turns the binary box back into text.
     ''' </summary>
-    Private Sub btnConverter_Click(sender As Object, e As EventArgs) Handles btnConverterString.Click
+    Private Sub btnConverterString_Click(sender As Object, e As EventArgs) Handles btnConverterString.Click
         Try
             ' Whitespace-only input counts as empty and gets the warning.
             If Not String.IsNullOrWhiteSpace(txtBinary.Text) Then
